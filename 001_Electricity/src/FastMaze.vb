@@ -143,4 +143,8 @@ Module FastMaze
     'demo finish
     Public frmend As New EndDemo()
     Public level As Integer
+
+    Sub Main()
+        Application.Run(start)
+    End Sub
 End Module

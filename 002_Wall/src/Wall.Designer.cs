@@ -1,5 +1,7 @@
 namespace Wall {
     public partial class Wall {
+        private System.ComponentModel.IContainer components = null;
+
         protected override void Dispose(bool disposing) {
             if (disposing && (components != null)) {
                 components.Dispose();

@@ -4,6 +4,11 @@ using System.Windows.Forms;
 // 继承<see cref="PictureBox"/>类实现自定义控件
 namespace Wall {
     public partial class Wall : PictureBox {
+        /// <summary>
+        /// 控件的位置与大小，供碰撞检测使用
+        /// </summary>
+        public System.Drawing.Rectangle Bound;
+
         //! 控件默认构造函数
         public Wall() {
             // Hooked before InitializeComponent, so any resize it causes is already copied into

@@ -1,0 +1,59 @@
+Partial Class GameOver
+	Inherits System.Windows.Forms.Form
+
+	'Form overrides dispose to clean up the component list.
+	Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+		If disposing Then
+			If Not components Is Nothing Then
+				components.Dispose()
+			End If
+		End If
+		MyBase.Dispose(disposing)
+	End Sub
+
+	'Required by the Windows Form Designer
+	Private components As System.ComponentModel.IContainer
+	Friend WithEvents Label1 As System.Windows.Forms.Label
+
+	'NOTE: The following procedure is required by the Windows Form Designer
+	'It can be modified using the Windows Form Designer.
+	'Do not modify it using the code editor.
+	Friend WithEvents cmdQuit As System.Windows.Forms.Button
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+		Me.cmdQuit = New System.Windows.Forms.Button
+		Me.Label1 = New System.Windows.Forms.Label
+		Me.SuspendLayout()
+		'
+		'cmdQuit
+		'
+		Me.cmdQuit.Location = New System.Drawing.Point(108, 192)
+		Me.cmdQuit.Name = "cmdQuit"
+		Me.cmdQuit.Size = New System.Drawing.Size(75, 56)
+		Me.cmdQuit.TabIndex = 0
+		Me.cmdQuit.Text = "&Quit"
+		'
+		'Label1
+		'
+		Me.Label1.Font = New System.Drawing.Font("Sylfaen", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label1.Location = New System.Drawing.Point(0, 64)
+		Me.Label1.Name = "Label1"
+		Me.Label1.Size = New System.Drawing.Size(292, 40)
+		Me.Label1.TabIndex = 1
+		Me.Label1.Text = "Game Over"
+		Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+		'
+		'GameOver
+		'
+		Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+		Me.ClientSize = New System.Drawing.Size(292, 266)
+		Me.ControlBox = False
+		Me.Controls.Add(Me.Label1)
+		Me.Controls.Add(Me.cmdQuit)
+		Me.Name = "GameOver"
+		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+		Me.Text = "Game Over"
+		Me.ResumeLayout(False)
+
+	End Sub
+
+End Class

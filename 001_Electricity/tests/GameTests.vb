@@ -1,0 +1,170 @@
+' The forms are made once by module FastMaze and shared by every test, and their timers tick only
+' on the thread that made them, so all tests run one at a time on one thread.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True, MaxParallelThreads:=1)>
+
+''' <summary>
+''' Drives the real forms of module FastMaze: their buttons, their KeyDown handling and their timers.
+''' </summary>
+Public Class GameTests
+
+    ''' <summary>
+    ''' Each test starts with every form hidden and every block standing still.
+    ''' </summary>
+    Public Sub New()
+        For Each form As Form In New Form() {start, Level1, frmlevel2, frmlevel3, game, frmwin, frmend}
+            form.Hide()
+        Next
+        Direction = ""
+        Direction2 = ""
+        Direction3 = ""
+        ' Reaching level 2's goal stops its timer.
+        frmlevel2.tmrMove.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Pumps the message loop, and so the forms' timers, until done holds or the time is up.
+    ''' </summary>
+    Private Shared Function PumpUntil(done As Func(Of Boolean), Optional milliseconds As Integer = 5000) As Boolean
+        Dim clock = Diagnostics.Stopwatch.StartNew()
+        Do Until done() OrElse clock.ElapsedMilliseconds > milliseconds
+            Application.DoEvents()
+        Loop
+        Return done()
+    End Function
+
+    ''' <summary>
+    ''' Presses an arrow key on a level, through that form's own KeyDown handling.
+    ''' </summary>
+    Private Shared Sub Press(form As Form, key As Keys)
+        Dim onKeyDown = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        onKeyDown.Invoke(form, New Object() {New KeyEventArgs(key)})
+    End Sub
+
+    ''' <summary>
+    ''' Shows a level, puts its block one pixel before target and sends it there with the arrow key.
+    ''' </summary>
+    Private Shared Sub Approach(form As Form, ball As PictureBox, target As Control, key As Keys)
+        form.Show()
+        Select Case key
+            Case Keys.Right
+                ball.Location = New Point(target.Left - ball.Width - 1, target.Top)
+            Case Keys.Down
+                ball.Location = New Point(target.Left, target.Top - ball.Height - 1)
+            Case Keys.Up
+                ball.Location = New Point(target.Left, target.Bottom + 1)
+        End Select
+        Press(form, key)
+    End Sub
+
+    ''' <summary>
+    ''' Asserts that the block is hit, stopped and stays where it stopped.
+    ''' </summary>
+    Private Shared Sub AssertStopped(ball As PictureBox, direction As Func(Of String))
+        Assert.True(PumpUntil(Function() game.Visible))
+        Assert.Equal("", direction())
+        Dim stoppedAt = ball.Location
+        PumpUntil(Function() ball.Location <> stoppedAt, 200)
+        Assert.Equal(stoppedAt, ball.Location)
+    End Sub
+
+    <Fact>
+    Public Sub StartShowsTheStartForm()
+        Dim shown = False
+        ' Destroying the start form's window ends Main's message loop as closing it would, but
+        ' leaves the shared form undisposed for the other tests.
+        Dim look As EventHandler = Sub()
+                                       shown = start.Visible AndAlso start.Text = "Fast Maze"
+                                       GetType(Control).GetMethod("DestroyHandle", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(start, Nothing)
+                                   End Sub
+        AddHandler Application.Idle, look
+        FastMaze.Main()
+        RemoveHandler Application.Idle, look
+        Assert.True(shown)
+    End Sub
+
+    <Fact>
+    Public Sub NewGameHidesTheStartFormAndShowsLevel1()
+        start.Show()
+        level = 3
+        start.cmdNew.PerformClick()
+        Assert.False(start.Visible)
+        Assert.True(Level1.Visible)
+        Assert.Equal(1, level)
+    End Sub
+
+    <Fact>
+    Public Sub ArrowKeyMovesTheBlockStepByStep()
+        Level1.Show()
+        Level1.ball.Location = New Point(24, 280)
+        Press(Level1, Keys.Right)
+        Assert.Equal("right", Direction)
+        Assert.True(PumpUntil(Function() Level1.ball.Left >= 24 + 3 * Speed))
+        Assert.Equal(0, (Level1.ball.Left - 24) Mod Speed)
+        Assert.Equal(280, Level1.ball.Top)
+    End Sub
+
+    <Fact>
+    Public Sub RunningIntoAWallStopsTheBlockAndShowsGameOver()
+        Approach(Level1, Level1.ball, Level1.Wall6, Keys.Right)
+        AssertStopped(Level1.ball, Function() Direction)
+        Assert.False(Level1.Visible)
+
+        game.Hide()
+        Approach(frmlevel2, frmlevel2.ball, frmlevel2.Wall5, Keys.Right)
+        AssertStopped(frmlevel2.ball, Function() Direction2)
+
+        game.Hide()
+        Level1.Show()
+        Approach(frmlevel3, frmlevel3.ball, frmlevel3.Wall5, Keys.Right)
+        AssertStopped(frmlevel3.ball, Function() Direction3)
+    End Sub
+
+    <Fact>
+    Public Sub GoalsOfLevels1And2ShowTheWinDialog()
+        Approach(Level1, Level1.ball, Level1.Goal, Keys.Down)
+        Assert.True(PumpUntil(Function() frmwin.Visible))
+        Assert.False(Level1.Visible)
+        Assert.Equal(2, level)
+        Assert.Equal(New Point(24, 280), Level1.ball.Location)
+
+        frmwin.Hide()
+        Approach(frmlevel2, frmlevel2.ball, frmlevel2.goal, Keys.Down)
+        Assert.True(PumpUntil(Function() frmwin.Visible))
+        Assert.False(frmlevel2.Visible)
+        Assert.Equal(3, level)
+        Assert.False(frmlevel2.tmrMove.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub ContinueShowsTheLevelThatLevelNames()
+        level = 2
+        frmwin.Show()
+        frmwin.cmdContinue.PerformClick()
+        Assert.False(frmwin.Visible)
+        Assert.True(frmlevel2.Visible)
+
+        level = 3
+        frmwin.Show()
+        frmwin.cmdContinue.PerformClick()
+        Assert.False(frmwin.Visible)
+        Assert.True(frmlevel3.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub GoalOfLevel3ShowsTheEndOfDemoNotice()
+        Level1.Show()
+        Approach(frmlevel3, frmlevel3.ball, frmlevel3.goal, Keys.Up)
+        Assert.True(PumpUntil(Function() frmend.Visible))
+        Assert.False(frmlevel3.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub WallBoundsAreWhereTheFormsPutTheWalls()
+        For Each form As Form In New Form() {Level1, frmlevel2, frmlevel3}
+            form.Show()
+            For Each mazeWall In form.Controls.OfType(Of Wall.Wall)()
+                Assert.Equal(mazeWall.Bounds, mazeWall.Bound)
+            Next
+        Next
+    End Sub
+End Class
