@@ -32,6 +32,6 @@ Public Class frmStart
 	End Sub
 
 	Private Sub cmdLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLoad.Click
-		frminstructions.Show()
+		frminstructions.ShowDialog()
 	End Sub
 End Class

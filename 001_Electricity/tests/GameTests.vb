@@ -159,6 +159,25 @@ Public Class GameTests
     End Sub
 
     <Fact>
+    Public Sub InstructionsOpenAgainAfterTheyAreClosed()
+        start.Show()
+        Dim timesRead = 0
+        Using closer As New Timer With {.Interval = 1, .Enabled = True}
+            AddHandler closer.Tick, Sub()
+                                        If frminstructions.Visible Then
+                                            timesRead += 1
+                                            frminstructions.Close()
+                                        End If
+                                    End Sub
+            For Each click In Enumerable.Range(1, 2)
+                start.cmdLoad.PerformClick()
+                PumpUntil(Function() Not frminstructions.Visible)
+            Next
+        End Using
+        Assert.Equal(2, timesRead)
+    End Sub
+
+    <Fact>
     Public Sub WallBoundsAreWhereTheFormsPutTheWalls()
         For Each form As Form In New Form() {Level1, frmlevel2, frmlevel3}
             form.Show()
