@@ -8,9 +8,11 @@
 Public Class GameTests
 
     ''' <summary>
-    ''' Each test starts with every form hidden and every block standing still.
+    ''' Each test starts with every form hidden and every block standing still. Level 1 is loaded
+    ''' first, as in the game, since level 3 tests the rctBall that level 1's Load sizes.
     ''' </summary>
     Public Sub New()
+        Level1.Show()
         For Each form As Form In New Form() {start, Level1, frmlevel2, frmlevel3, game, frmwin, frmend}
             form.Hide()
         Next
@@ -114,7 +116,6 @@ Public Class GameTests
         AssertStopped(frmlevel2.ball, Function() Direction2)
 
         game.Hide()
-        Level1.Show()
         Approach(frmlevel3, frmlevel3.ball, frmlevel3.Wall5, Keys.Right)
         AssertStopped(frmlevel3.ball, Function() Direction3)
     End Sub
@@ -152,7 +153,6 @@ Public Class GameTests
 
     <Fact>
     Public Sub GoalOfLevel3ShowsTheEndOfDemoNotice()
-        Level1.Show()
         Approach(frmlevel3, frmlevel3.ball, frmlevel3.goal, Keys.Up)
         Assert.True(PumpUntil(Function() frmend.Visible))
         Assert.False(frmlevel3.Visible)
