@@ -18,56 +18,66 @@ Public Class frmMain
         rctBall.X = ball.Left
         rctBall.Y = ball.Top
 
-        ' Any wall hit stops the ball, hides level 1 and shows the game over form.
+        ' Any wall hit stops the ball and the timer, hides level 1 and shows the game over form.
         If rctBall.IntersectsWith(Wall1.Bound) Then
             Direction = ""
             Level1.Hide()
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall2.Bound) Then
             Direction = ""
             Level1.Hide()
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall3.Bound) Then
             Direction = ""
             Level1.Hide()
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall4.Bound) Then
             Direction = ""
             Level1.Hide()
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall5.Bound) Then
             Direction = ""
             Level1.Hide()
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall6.Bound) Then
             Direction = ""
             Level1.Hide()
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall7.Bound) Then
             Direction = ""
             Level1.Hide()
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall8.Bound) Then
             Direction = ""
             Level1.Hide()
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall9.Bound) Then
             Direction = ""
             Level1.Hide()
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall10.Bound) Then
             Direction = ""
             Level1.Hide()
             game.Show()
+            tmrMove.Enabled = False
         End If
         ' Reaching the goal puts the ball back at its designer start point (24, 280) and moves on
         ' to level 2.

@@ -30,53 +30,65 @@ Partial Public Class level2
         rctball.X = ball.Left
         rctball.Y = ball.Top
         If rctball.IntersectsWith(Wall1.Bound) Then
-            ' Clearing the direction halts the block, but the timer keeps running.
+            ' Clearing the direction halts the block, and stopping the timer ends the level.
             Direction2 = ""
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctball.IntersectsWith(Wall2.Bound) Then
             Direction2 = ""
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctball.IntersectsWith(Wall3.Bound) Then
             Direction2 = ""
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctball.IntersectsWith(Wall4.Bound) Then
             Direction2 = ""
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctball.IntersectsWith(Wall5.Bound) Then
             Direction2 = ""
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctball.IntersectsWith(Wall6.Bound) Then
             Direction2 = ""
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctball.IntersectsWith(Wall7.Bound) Then
             Direction2 = ""
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctball.IntersectsWith(Wall8.Bound) Then
             Direction2 = ""
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctball.IntersectsWith(Wall9.Bound) Then
             Direction2 = ""
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctball.IntersectsWith(Wall10.Bound) Then
             Direction2 = ""
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctball.IntersectsWith(Wall11.Bound) Then
             Direction2 = ""
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctball.IntersectsWith(Wall12.Bound) Then
             Direction2 = ""
             game.Show()
+            tmrMove.Enabled = False
         End If
         If rctball.IntersectsWith(goal.Bound) Then
             Direction2 = ""

@@ -60,101 +60,123 @@ Public Class level3
         rctBall.X = ball.Left
         rctBall.Y = ball.Top
 
-        ' Clearing Direction3 stops the ball, but the timer keeps ticking. Every wall is tested,
+        ' Clearing Direction3 stops the ball, and stopping the timer ends the level. Every wall is tested,
         ' so the game-over form can be shown more than once in one tick.
         If rctBall.IntersectsWith(Wall1.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall2.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall3.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall4.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
 
         End If
         If rctBall.IntersectsWith(Wall5.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall6.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
 
         End If
         If rctBall.IntersectsWith(Wall7.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall8.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall9.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall10.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
         End If
 
         If rctBall.IntersectsWith(Wall11.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall12.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall13.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall14.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall15.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall16.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall17.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
 
         End If
         If rctBall.IntersectsWith(Wall18.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall19.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall20.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
         End If
         If rctBall.IntersectsWith(Wall21.Bound) Then
             Direction3 = ""
             game.Show()
+            Timer1.Enabled = False
         End If
         ' The goal is tested after the walls, in the same tick.
         If rctBall.IntersectsWith(goal.Bound) Then
             Direction3 = ""
             frmlevel3.Hide()
             frmend.Show()
+            Timer1.Enabled = False
 
         End If
 

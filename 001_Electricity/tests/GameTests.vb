@@ -19,8 +19,14 @@ Public Class GameTests
         Direction = ""
         Direction2 = ""
         Direction3 = ""
-        ' Reaching level 2's goal stops its timer.
+        ' A wall hit stops a level's timer, and so do the goals of levels 2 and 3. Each block is put
+        ' outside its maze first, so that the restarted timers do not meet the last test's hit again.
+        For Each ball In New PictureBox() {Level1.ball, frmlevel2.ball, frmlevel3.ball}
+            ball.Location = New Point(-100, -100)
+        Next
+        Level1.tmrMove.Enabled = True
         frmlevel2.tmrMove.Enabled = True
+        frmlevel3.Timer1.Enabled = True
     End Sub
 
     ''' <summary>
@@ -59,13 +65,17 @@ Public Class GameTests
     End Sub
 
     ''' <summary>
-    ''' Asserts that the block is hit, stopped and stays where it stopped.
+    ''' Asserts that the block is hit and stopped, and that the level stays over: game over, once
+    ''' hidden, is not shown again, and an arrow key no longer moves the block.
     ''' </summary>
-    Private Shared Sub AssertStopped(ball As PictureBox, direction As Func(Of String))
+    Private Shared Sub AssertStopped(form As Form, ball As PictureBox, direction As Func(Of String))
         Assert.True(PumpUntil(Function() game.Visible))
         Assert.Equal("", direction())
+        game.Hide()
+        Press(form, Keys.Left)
         Dim stoppedAt = ball.Location
-        PumpUntil(Function() ball.Location <> stoppedAt, 200)
+        PumpUntil(Function() game.Visible OrElse ball.Location <> stoppedAt, 200)
+        Assert.False(game.Visible)
         Assert.Equal(stoppedAt, ball.Location)
     End Sub
 
@@ -108,16 +118,14 @@ Public Class GameTests
     <Fact>
     Public Sub RunningIntoAWallStopsTheBlockAndShowsGameOver()
         Approach(Level1, Level1.ball, Level1.Wall6, Keys.Right)
-        AssertStopped(Level1.ball, Function() Direction)
+        AssertStopped(Level1, Level1.ball, Function() Direction)
         Assert.False(Level1.Visible)
 
-        game.Hide()
         Approach(frmlevel2, frmlevel2.ball, frmlevel2.Wall5, Keys.Right)
-        AssertStopped(frmlevel2.ball, Function() Direction2)
+        AssertStopped(frmlevel2, frmlevel2.ball, Function() Direction2)
 
-        game.Hide()
         Approach(frmlevel3, frmlevel3.ball, frmlevel3.Wall5, Keys.Right)
-        AssertStopped(frmlevel3.ball, Function() Direction3)
+        AssertStopped(frmlevel3, frmlevel3.ball, Function() Direction3)
     End Sub
 
     <Fact>
@@ -156,6 +164,7 @@ Public Class GameTests
         Approach(frmlevel3, frmlevel3.ball, frmlevel3.goal, Keys.Up)
         Assert.True(PumpUntil(Function() frmend.Visible))
         Assert.False(frmlevel3.Visible)
+        Assert.False(frmlevel3.Timer1.Enabled)
     End Sub
 
     <Fact>
